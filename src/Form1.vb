@@ -6,9 +6,7 @@ Public Class Form1
 
     'generate random 0 or 1
     Private Function getRandom() As Integer
-        Dim x As Integer
-        x = r.Next(2) '0 or 1
-        Return x
+        Return r.Next(2) '0 or 1
     End Function
 
     'loops and random integers generate a 3x3 board using nested arrays
