@@ -37,23 +37,23 @@ Public Class Form1
 
     'display winner using nested arrays and conditional statements
     Private Sub displayWinner()
-        Dim xWins As Boolean = False
         Dim oWins As Boolean = False
+        Dim xWins As Boolean = False
         '3 horizontal rows and 3 vertical columns
         For i As Integer = 0 To 2
             If board(i, 0) = board(i, 1) And board(i, 1) = board(i, 2) Then
                 If board(i, 0) = 0 Then
-                    xWins = True
-                Else
                     oWins = True
+                Else
+                    xWins = True
                 End If
             End If
 
             If board(0, i) = board(1, i) And board(1, i) = board(2, i) Then
                 If board(0, i) = 0 Then
-                    xWins = True
-                Else
                     oWins = True
+                Else
+                    xWins = True
                 End If
             End If
         Next
@@ -61,27 +61,26 @@ Public Class Form1
         '2 diagonal rows
         If board(0, 0) = board(1, 1) And board(1, 1) = board(2, 2) Then
             If (board(0, 0) = 0) Then
-                xWins = True
-            Else
                 oWins = True
+            Else
+                xWins = True
             End If
         End If
 
         If board(0, 2) = board(1, 1) And board(1, 1) = board(2, 0) Then
             If (board(0, 2) = 0) Then
-                xWins = True
-            Else
                 oWins = True
+            Else
+                xWins = True
             End If
         End If
 
         ' The border appears only after a game has been judged.
         lblWinner.BorderStyle = BorderStyle.Fixed3D
-        ' xWins marks a line of 0s, shown as O, and oWins a line of 1s. Every square is filled, so
-        ' both can be set; that case, like no line, reports a tie.
-        If xWins = True And oWins = False Then
+        ' Every square is filled, so both can be set; that case, like no line, reports a tie.
+        If oWins = True And xWins = False Then
             lblWinner.Text = "O Wins!"
-        ElseIf xWins = False And oWins = True Then
+        ElseIf oWins = False And xWins = True Then
             lblWinner.Text = "X Wins!"
         Else
             lblWinner.Text = "It's a Tie!"
