@@ -16,8 +16,9 @@ Public Class Form1Tests
             f.btnNewGame.PerformClick()
             For i = 0 To 2
                 For j = 0 To 2
-                    Assert.Contains(f.Controls("lbl" & i & j).Text, {"O", "X"})
-                    marks &= f.Controls("lbl" & i & j).Text
+                    Dim mark = f.Controls("lbl" & i & j).Text
+                    Assert.Contains(mark, {"O", "X"})
+                    marks &= mark
                 Next
             Next
             Assert.Contains(f.lblWinner.Text, {"O Wins!", "X Wins!", "It's a Tie!"})
